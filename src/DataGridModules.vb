@@ -1752,6 +1752,10 @@ Module DataGridModules
 
     End Sub
 
+End Module
+
+Namespace marsDataGrid
+
     ''' <summary>
     ''' A DataGrid that exposes its protected vertical scroll bar and scroll handler through one
     ''' property, so the module can push the view to the bottom after each new row. The grids whose
@@ -1780,4 +1784,4 @@ Module DataGridModules
 
     End Class
 
-End Module
+End Namespace

@@ -152,6 +152,42 @@ Partial Module GroundFault
     End Sub
     '
 
+    ''' <summary>
+    ''' Measures the bus that globalGFbusSoapRotateCounter names (1 v400, 2 v400r, 3 v48, 4 v48r)
+    ''' and hands the current over under the lock count. The counter moves on to the next bus only
+    ''' when the next reading starts, so the switch drawing names the bus whose current it shows.
+    ''' The request flag stays set, so the worker keeps reading bus after bus.
+    ''' </summary>
+    Sub ThreadVersionGFDetection()
+        Dim gfService As New edu.bellanex.calveto.aloha.load_service
+        Dim busNumber As Integer
+        Dim current As Integer
+
+        WaitForCriticalCode()
+        System.Threading.Interlocked.Increment(Variables.lockCriticalCodeCount)
+        If Variables.globalGFbusSoapRotateCounter = Variables.globalLastGFbusSoapRotateCounter Then
+            Variables.globalGFbusSoapRotateCounter = Variables.globalGFbusSoapRotateCounter Mod 4 + 1
+        End If
+        busNumber = Variables.globalGFbusSoapRotateCounter
+        System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount)
+
+        current = gfService.checkGF(Choose(busNumber, "v400", "v400r", "v48", "v48r"))
+
+        WaitForCriticalCode()
+        System.Threading.Interlocked.Increment(Variables.lockCriticalCodeCount)
+        Variables.globalGFCurrent = current
+        Variables.globalLastGFbusSoapRotateCounter = busNumber
+        Variables.GroundFaultChildThreadHasGotNewValues = True
+        System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount)
+    End Sub
+
+    Private Sub WaitForCriticalCode()
+        Do While (Variables.lockCriticalCodeCount > 0)
+            Thread.Sleep(1)
+        Loop
+    End Sub
+    '
+
     Sub updateGroundFaultSwitchGraphics()
         '
         Dim sTempDataRcvd1 As String

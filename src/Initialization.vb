@@ -1190,4 +1190,27 @@ Cleanup3:
             '"A value of -1 for both 400 v and 48 v on lvbustie13 indicates that the load isn't currently connected.  A value of 0 means that it's connected but currently switched "Off"."
         End If
     End Function
+    '*****************************************************************************************
+    ''' <summary>
+    ''' Sends one load's update by setLoad: State is -1 not connected (deadface open), 0 switched
+    ''' off, 1 on. Name and CurrentLimit (in A, sent in mA) go along when the screen's box gives
+    ''' them. Returns the server's reply.
+    ''' </summary>
+    Function SetLoadState(ByVal LoadID As String, ByVal State As Integer, Optional ByVal Name As String = Nothing, Optional ByVal CurrentLimit As Double = 0) As String
+        Dim loadService As New edu.bellanex.calveto.aloha.load_service
+        Dim loadUpdateObject As New edu.bellanex.calveto.aloha.loadUpdateType
+        loadUpdateObject.state = State
+        loadUpdateObject.name = Name
+        loadUpdateObject.current_limit = CInt(CurrentLimit * 1000)
+        Return loadService.setLoad(LoadID, loadUpdateObject)
+    End Function
+
+    ''' <summary>
+    ''' A switch or deadface tile asks Yes/No, as FLRun_Click does, and only then sends NewState.
+    ''' </summary>
+    Sub ConfirmAndSetLoadState(ByVal LoadID As String, ByVal NewState As Integer)
+        Dim Reply As MsgBoxResult
+        Reply = MsgBox("Set " & LoadID & " to " & Choose(NewState + 2, "deadface open", "switch open", "switch closed") & "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Confirm Operation")
+        If Reply = MsgBoxResult.Yes Then SetLoadState(LoadID, NewState)
+    End Sub
 End Module

@@ -1,78 +1,78 @@
 Partial Class PMACS48Vintload
 #Region "Windows Form Designer generated code "
     Inherits System.Windows.Forms.Form
-    Public Overridable WithEvents _LoadID48Int_0 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _Int48ILimit_0 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _IntLoad48Close_0 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48Send_0 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48SwitchClose_0 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48SwitchOpen_0 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _Label1_0 As System.Windows.Forms.Label
-    Public Overridable WithEvents _I48_0 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48ILimit_0 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48Config_0 As System.Windows.Forms.GroupBox
-    Public Overridable WithEvents _LoadID48Int_1 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _Int48ILimit_1 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _IntLoad48SwitchOpen_1 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48SwitchClose_1 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48Send_1 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48Close_1 As System.Windows.Forms.Button
-    Public Overridable WithEvents _Label1_1 As System.Windows.Forms.Label
-    Public Overridable WithEvents _I48_1 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48ILimit_1 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48Config_1 As System.Windows.Forms.GroupBox
-    Public Overridable WithEvents _LoadID48Int_3 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _Int48ILimit_3 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _IntLoad48Close_3 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48Send_3 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48SwitchClose_3 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48SwitchOpen_3 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _Label1_3 As System.Windows.Forms.Label
-    Public Overridable WithEvents _I48_3 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48ILimit_3 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48Config_3 As System.Windows.Forms.GroupBox
-    Public Overridable WithEvents _LoadID48Int_4 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _Int48ILimit_4 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _IntLoad48Close_4 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48Send_4 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48SwitchClose_4 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48SwitchOpen_4 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _Label1_4 As System.Windows.Forms.Label
-    Public Overridable WithEvents _I48_4 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48ILimit_4 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48Config_4 As System.Windows.Forms.GroupBox
-    Public Overridable WithEvents _LoadID48Int_5 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _Int48ILimit_5 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _IntLoad48Close_5 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48Send_5 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48SwitchClose_5 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48SwitchOpen_5 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _Label1_5 As System.Windows.Forms.Label
-    Public Overridable WithEvents _I48_5 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48ILimit_5 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48Config_5 As System.Windows.Forms.GroupBox
-    Public Overridable WithEvents _IntLoad48SwitchOpen_6 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48SwitchClose_6 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48Send_6 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48Close_6 As System.Windows.Forms.Button
-    Public Overridable WithEvents _Int48ILimit_6 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _LoadID48Int_6 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _IntLoad48ILimit_6 As System.Windows.Forms.Label
-    Public Overridable WithEvents _I48_6 As System.Windows.Forms.Label
-    Public Overridable WithEvents _Label1_6 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48Config_6 As System.Windows.Forms.GroupBox
-    Public Overridable WithEvents _LabelIntLoad48_6 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48_6 As System.Windows.Forms.Panel
-    Public Overridable WithEvents _Load_48IntI_6 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _LoadID48Int_2 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _Int48ILimit_2 As System.Windows.Forms.TextBox
-    Public Overridable WithEvents _IntLoad48Close_2 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48Send_2 As System.Windows.Forms.Button
-    Public Overridable WithEvents _IntLoad48SwitchClose_2 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _IntLoad48SwitchOpen_2 As System.Windows.Forms.RadioButton
-    Public Overridable WithEvents _Label1_2 As System.Windows.Forms.Label
-    Public Overridable WithEvents _I48_2 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48ILimit_2 As System.Windows.Forms.Label
-    Public Overridable WithEvents _IntLoad48Config_2 As System.Windows.Forms.GroupBox
+    Public WithEvents _LoadID48Int_0 As System.Windows.Forms.TextBox
+    Public WithEvents _Int48ILimit_0 As System.Windows.Forms.TextBox
+    Public WithEvents _IntLoad48Close_0 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48Send_0 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48SwitchClose_0 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48SwitchOpen_0 As System.Windows.Forms.RadioButton
+    Public WithEvents _Label1_0 As System.Windows.Forms.Label
+    Public WithEvents _I48_0 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48ILimit_0 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Config_0 As System.Windows.Forms.GroupBox
+    Public WithEvents _LoadID48Int_1 As System.Windows.Forms.TextBox
+    Public WithEvents _Int48ILimit_1 As System.Windows.Forms.TextBox
+    Public WithEvents _IntLoad48SwitchOpen_1 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48SwitchClose_1 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48Send_1 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48Close_1 As System.Windows.Forms.Button
+    Public WithEvents _Label1_1 As System.Windows.Forms.Label
+    Public WithEvents _I48_1 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48ILimit_1 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Config_1 As System.Windows.Forms.GroupBox
+    Public WithEvents _LoadID48Int_3 As System.Windows.Forms.TextBox
+    Public WithEvents _Int48ILimit_3 As System.Windows.Forms.TextBox
+    Public WithEvents _IntLoad48Close_3 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48Send_3 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48SwitchClose_3 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48SwitchOpen_3 As System.Windows.Forms.RadioButton
+    Public WithEvents _Label1_3 As System.Windows.Forms.Label
+    Public WithEvents _I48_3 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48ILimit_3 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Config_3 As System.Windows.Forms.GroupBox
+    Public WithEvents _LoadID48Int_4 As System.Windows.Forms.TextBox
+    Public WithEvents _Int48ILimit_4 As System.Windows.Forms.TextBox
+    Public WithEvents _IntLoad48Close_4 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48Send_4 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48SwitchClose_4 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48SwitchOpen_4 As System.Windows.Forms.RadioButton
+    Public WithEvents _Label1_4 As System.Windows.Forms.Label
+    Public WithEvents _I48_4 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48ILimit_4 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Config_4 As System.Windows.Forms.GroupBox
+    Public WithEvents _LoadID48Int_5 As System.Windows.Forms.TextBox
+    Public WithEvents _Int48ILimit_5 As System.Windows.Forms.TextBox
+    Public WithEvents _IntLoad48Close_5 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48Send_5 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48SwitchClose_5 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48SwitchOpen_5 As System.Windows.Forms.RadioButton
+    Public WithEvents _Label1_5 As System.Windows.Forms.Label
+    Public WithEvents _I48_5 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48ILimit_5 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Config_5 As System.Windows.Forms.GroupBox
+    Public WithEvents _IntLoad48SwitchOpen_6 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48SwitchClose_6 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48Send_6 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48Close_6 As System.Windows.Forms.Button
+    Public WithEvents _Int48ILimit_6 As System.Windows.Forms.TextBox
+    Public WithEvents _LoadID48Int_6 As System.Windows.Forms.TextBox
+    Public WithEvents _IntLoad48ILimit_6 As System.Windows.Forms.Label
+    Public WithEvents _I48_6 As System.Windows.Forms.Label
+    Public WithEvents _Label1_6 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Config_6 As System.Windows.Forms.GroupBox
+    Public WithEvents _LabelIntLoad48_6 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48_6 As System.Windows.Forms.Panel
+    Public WithEvents _Load_48IntI_6 As System.Windows.Forms.TextBox
+    Public WithEvents _LoadID48Int_2 As System.Windows.Forms.TextBox
+    Public WithEvents _Int48ILimit_2 As System.Windows.Forms.TextBox
+    Public WithEvents _IntLoad48Close_2 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48Send_2 As System.Windows.Forms.Button
+    Public WithEvents _IntLoad48SwitchClose_2 As System.Windows.Forms.RadioButton
+    Public WithEvents _IntLoad48SwitchOpen_2 As System.Windows.Forms.RadioButton
+    Public WithEvents _Label1_2 As System.Windows.Forms.Label
+    Public WithEvents _I48_2 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48ILimit_2 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Config_2 As System.Windows.Forms.GroupBox
 #End Region 
 End Class

@@ -94,5 +94,18 @@ Friend Class PMACS5Vintload
         activeFlag = False
     End Sub
 
+    ' Joined by AddHandler in New. 5 V loads are /1/internal/1 and 2.
+    Private Sub IntLoad5Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim Index As Short = IntLoad5Send.GetIndex(eventSender)
+        Initialization.SetLoadState("/1/internal/" & (Index + 1), IIf(IntLoad5SwitchClose(Index).Checked, 1, 0), LoadID5Int(Index).Text, Val(Int5ILimit(Index).Text))
+        IntLoad5Config(Index).Visible = False
+        activeFlag = False
+    End Sub
+
+    Private Sub Switch5_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim Index As Short = Switch5.GetIndex(eventSender)
+        Initialization.ConfirmAndSetLoadState("/1/internal/" & (Index + 1), IIf(IntLoads5(Index).Load5S, 0, 1))
+    End Sub
+
 
 End Class

@@ -58,7 +58,6 @@ Partial Friend Class PMACSengsensor
     ''' Set from outside the constructor to force the next instance to become the default one.
     ''' </summary>
     Private Shared m_InitializingDefInstance As Boolean
-    Public Shared Property DefInstance() As PMACSengsensor
 
     ''' <summary>
     ''' Every instance created, default or not, ends by showing the start-up screen. The designer

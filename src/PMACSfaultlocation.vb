@@ -43,6 +43,7 @@ Partial Friend Class PMACSfaultlocation
                     FaultLocationStatus.Text = "Fault Location is not running"
                     FaultLocationStatus.ForeColor = System.Drawing.Color.Red
                     PMACSmain.DefInstance.TimerUpdateEvents.Enabled = True
+                    wantPauseLoadDataThread = False
                     MsgBox("Server is Busy at this moment. Try running Fault Location at another time.")
                 End If
             End If
@@ -80,6 +81,7 @@ Partial Friend Class PMACSfaultlocation
 		FaultLocationStatus.ForeColor = System.Drawing.Color.Red
 
 		PMACSmain.DefInstance.TimerUpdateEvents.Enabled = True
+		wantPauseLoadDataThread = False
 	End Sub
 #Region "Upgrade Support "
 	Private Shared m_vb6FormDefInstance As PMACSfaultlocation

@@ -154,6 +154,22 @@ Partial Friend Class PMACSgroundfault
         activeFlag = False
     End Sub
 
+    ' The setpoints are the client's own thresholds in uA: the verdict compares each bus's current
+    ' with them.
+    Private Sub GFSet400Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GFSet400Send.Click
+        Science.GF400HighSetpoint = Val(GF400HighSetpoint.Text)
+        Science.GF400LowSetpoint = Val(GF400LowSetPoint.Text)
+        Initialization.GFInitialize(Science)
+        GFSet400Close_Click(eventSender, eventArgs)
+    End Sub
+
+    Private Sub GFSet48Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GFSet48Send.Click
+        Science.GF48HighSetpoint = Val(GF48HighSetpoint.Text)
+        Science.GF48LowSetpoint = Val(GF48LowSetPoint.Text)
+        Initialization.GFInitialize(Science)
+        GFSet48Close_Click(eventSender, eventArgs)
+    End Sub
+
     Private Sub PauseGFDetection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseGFDetection.Click
         ' This flag is what GFTesting_Click checks before allowing a test.
         wantPauseGfCheckThread = True

@@ -409,7 +409,7 @@ Partial Friend Class PMACSmain
 
     End Sub
 
-    Private Sub SSVI_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub SSVI_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove
 
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
@@ -425,7 +425,7 @@ Partial Friend Class PMACSmain
         HelpContent.ForeColor = System.Drawing.Color.White
 
     End Sub
-    Private Sub SNVI_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub SNVI_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseMove
 
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
@@ -440,6 +440,66 @@ Partial Friend Class PMACSmain
         HelpContent.BackColor = System.Drawing.Color.Black
         HelpContent.ForeColor = System.Drawing.Color.Yellow
 
+    End Sub
+
+    ''' <summary>
+    ''' This opens the screen whose radio button is checked in the selection panel, as its menu item
+    ''' does, and hides the panel.
+    ''' </summary>
+    Private Sub confirm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles confirm.Click
+        If ExtLoad.Checked Then
+            mnuExtLoad_Click(eventSender, eventArgs)
+        ElseIf IntLoad.Checked Then
+            mnuIntload_Click(eventSender, eventArgs)
+        ElseIf IntLoad48.Checked Then
+            mnuIntLoad48_Click(eventSender, eventArgs)
+        ElseIf IntLoad12.Checked Then
+            mnuIntLoad12_Click(eventSender, eventArgs)
+        ElseIf IntLoad5.Checked Then
+            mnuIntLoad5_Click(eventSender, eventArgs)
+        ElseIf EngSensor.Checked Then
+            mnuEngSensor_Click(eventSender, eventArgs)
+        End If
+        OpenSciNode.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The worker threads are foreground threads that never return, so the process itself is
+    ''' ended.
+    ''' </summary>
+    Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Click
+        End
+    End Sub
+
+    Sub mnuAboutMars_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAboutMars.Click
+        SetGridSize.Visible = False
+        OpenSciNode.Visible = False
+        HelpContext.Visible = False
+        MenuHelp.Visible = True
+        Dim HelpMsg As String
+        HelpMsg = "MARS is the underwater science node that this console powers, with its Shore Station." & vbNewLine & vbNewLine
+        HelpMsg = HelpMsg & "Its Shore Station feeds power to the Science Node, where the Node Power Controller switches the External Loads and the 48V, 12V and 5V Internal Loads, the MV Converters bring the voltage down, and the Engineering Sensors report temperatures, humidity and pressures."
+        MenuHelpContent.Text = HelpMsg
+    End Sub
+
+    Private Sub mnuAboutPMACS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuAboutPMACS.Click
+        SetGridSize.Visible = False
+        OpenSciNode.Visible = False
+        HelpContext.Visible = False
+        MenuHelp.Visible = True
+        Dim HelpMsg As String
+        HelpMsg = "PMACS is the power monitoring and control console of MARS." & vbNewLine & vbNewLine
+        HelpMsg = HelpMsg & "It shows the Shore Station, Science Node and State Estimation data tables, switches the External and Internal Loads, controls the Shore Power Supply, watches for ground faults, runs Topology Identification and Fault Location, and keeps the Events Log." & vbNewLine
+        HelpMsg = HelpMsg & "Remote clients can watch but not switch."
+        MenuHelpContent.Text = HelpMsg
+    End Sub
+
+    Private Sub mnuDisconnectExtLoad_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuDisconnectExtLoad.Click
+        Initialization.DefaultData(1)
+    End Sub
+
+    Private Sub mnuDisconnectIntLoad_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuDisconnectIntLoad.Click
+        Initialization.DefaultData(2)
     End Sub
 
     Private Sub HelpClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HelpClose.Click

@@ -4,7 +4,7 @@ Imports System.Math
 Imports Microsoft.VisualBasic.Compatibility
 
 
-Partial Public Class PMACSmain
+Partial Friend Class PMACSmain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
@@ -21,13 +21,13 @@ Partial Public Class PMACSmain
 
         Dim hadPollSuccess As Integer
         Dim deltaTimeFastPollLock As System.Double
-        Dim patientFastPollLockStartTime1 As Double = Timer
+        Dim patientFastPollLockStartTime1 As Double = Microsoft.VisualBasic.Timer
 
 
         ' Busy-waits on the GUI thread until no other code holds the shared counter; Timer counts
         ' seconds, so 30 means 30 seconds.
         While lockCriticalCodeCount > 0
-            deltaTimeFastPollLock = Math.Abs(patientFastPollLockStartTime1 - Timer)
+            deltaTimeFastPollLock = Math.Abs(patientFastPollLockStartTime1 - Microsoft.VisualBasic.Timer)
             If deltaTimeFastPollLock > 30 Then
                 'this section of code is a hack. We know sometimes the graphics update loop gets in.
                 '2/11/8  Right now, cure is to put in a message and just have the program reset/exit
@@ -77,10 +77,10 @@ Partial Public Class PMACSmain
         Else
             'Do not  want to call try method over and over again. only call once and just let it ride.
             If globalHaveCalledGroundFaultTimerTickOnce = False Then
-                patientFastPollLockStartTime1 = Timer
+                patientFastPollLockStartTime1 = Microsoft.VisualBasic.Timer
 
                 While lockCriticalCodeCount > 0
-                    deltaTimeFastPollLock = Math.Abs(patientFastPollLockStartTime1 - Timer)
+                    deltaTimeFastPollLock = Math.Abs(patientFastPollLockStartTime1 - Microsoft.VisualBasic.Timer)
                     If deltaTimeFastPollLock > 30 Then
                         'this section of code is a hack. We know sometimes the graphics update loop gets in.
                         '2/11/8  Right now, cure is to put in a message and just have the program reset/exit

@@ -32,11 +32,11 @@ Partial Friend Class PMACSmain
 		Dim TotalLoad48Current As Double
 		Dim index As Long
 		Dim varObj As Object
-		Dim startTime As Double = Timer
+		Dim startTime As Double = Microsoft.VisualBasic.Timer
 		' Spins until no other critical section holds the count. Timer is seconds since midnight,
 		' so the 30 second limit is measured on that clock.
 		Do While lockCriticalCodeCount > 0
-			If Math.Abs(startTime - Timer) > 30 Then 'The Big Problem Delay Is To Many Critical Code Sections That Haven't Exited
+			If Math.Abs(startTime - Microsoft.VisualBasic.Timer) > 30 Then 'The Big Problem Delay Is To Many Critical Code Sections That Haven't Exited
 				Dim msg As String
 				msg = "Error in Sub TimerLoadData_Tick(." & vbCrLf & vbCrLf
 				msg = msg & "Should never occur." & vbCrLf

@@ -114,6 +114,32 @@ Friend Class PMACSshore
         Frame3.Enabled = False
         Variables.activeFlag = False
     End Sub
+
+    ' Joined to their buttons by AddHandler in New.
+    Private Sub ShoreOnOffConfirm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim AlohaService As New edu.bellanex.calveto.aloha.load_service
+        Dim state As Integer = 0
+        If ShoreTurnOn.Checked Then state = 1
+        If AlohaService.setSPSState(state) = "ok" Then Variables.Shore.ShoreState = state
+        ShoreOnOffCancel_Click(sender, e)
+    End Sub
+
+    ' Limits are kept in V and A as the screen shows them, and sent in the units getSPS reports:
+    ' voltage in V, current in mA.
+    Private Sub ShoreSetLimitConfirm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim AlohaService As New edu.bellanex.calveto.aloha.load_service
+        Variables.Shore.ShoreVoltageLimit = Val(ShoreVLimit.Text)
+        Variables.Shore.ShoreCurrentLimit = Val(ShoreILimit.Text)
+        AlohaService.setSPSVoltage(CInt(Variables.Shore.ShoreVoltageLimit))
+        AlohaService.setSPSCurrent(CInt(Variables.Shore.ShoreCurrentLimit * 1000))
+        ShoreSetLimitCancel_Click(sender, e)
+    End Sub
+
+    Private Sub SetShoreTCConfirm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim AlohaService As New edu.bellanex.calveto.aloha.load_service
+        AlohaService.setSPSTc(CInt(Val(ShoreTC.Text)))
+        SetShoreTCCancel_Click(sender, e)
+    End Sub
 #End Region
 
 End Class
