@@ -1778,6 +1778,10 @@ Namespace marsDataGrid
                 ' large-increment scroll event, as if the user had paged to that position. Callers
                 ' pass 999999 to ask for a position past the end of the rows, which brings the
                 ' newest rows into view.
+                ' A bound grid holds the value to the last row that can head the view, and to the top
+                ' while every row fits and the scroll bar is hidden: it has no row
+                ' beyond that to scroll to.
+                If ListManager IsNot Nothing Then Value = Math.Max(0, Math.Min(Value, If(VertScrollBar.Visible, ListManager.Count - VisibleRowCount, 0)))
                 GridVScrolled(Me, New ScrollEventArgs(ScrollEventType.LargeIncrement, Value))
             End Set
         End Property

@@ -23,12 +23,14 @@ Namespace edu.bellanex.calveto.aloha
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
 
         ''' <summary>
-        ''' A new instance always points at the fixed endpoint. Url is read when each call is made,
+        ''' A new instance points at the fixed endpoint unless PMACS_SERVICE_URL names another. Url is read when each call is made,
         ''' so changing it before a call redirects that call.
         ''' </summary>
         Public Sub New()
             MyBase.New
             Me.Url = "http://203.0.113.15:8080/pmacs"
+            ' PMACS_SERVICE_URL, where set, points every call at another server.
+            If Environment.GetEnvironmentVariable("PMACS_SERVICE_URL") <> "" Then Me.Url = Environment.GetEnvironmentVariable("PMACS_SERVICE_URL")
         End Sub
 
         ''' <summary>
