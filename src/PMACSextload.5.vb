@@ -24,11 +24,12 @@ Partial Friend Class PMACSextload
 	Private Sub PMACSextload_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Click
 		Dim a As Short
 		
-		' Clicking the form background hides all eight configuration panels. activeFlag is left
-		' unchanged here.
+		' Clicking the form background hides all eight configuration panels and, as their Cancel
+		' does, clears activeFlag.
 		For a = 0 To 7
 			LoadConfig(a).Visible = False
 		Next a
+		Variables.activeFlag = False
 		
 	End Sub
 	
@@ -93,6 +94,48 @@ Dim Index As Integer = LoadClose.GetIndex(eventSender)
 		' Closing a panel clears activeFlag, which the open handlers set.
 		LoadConfig(Index).Visible = False
 		Variables.activeFlag = False
+	End Sub
+
+	''' <summary>
+	''' Sends both sides of the load from its configuration box: name, current limit (A on screen,
+	''' mA on the wire) and the state its radios choose, deadface open -1, switch closed 1, else 0.
+	''' </summary>
+	Private Sub LoadSend_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoadSend.Click
+		Dim Index As Integer = LoadSend.GetIndex(eventSender)
+		Initialization.SetLoadState("/1/external/" & (Index + 1) & "/v400", ChosenState(LoadDeadfaceOpen_400(Index).Checked, LoadSwitchClose_400(Index).Checked), LoadID400(Index).Text, Val(LoadILimit400(Index).Text))
+		Initialization.SetLoadState("/1/external/" & (Index + 1) & "/v48", ChosenState(LoadDeadfaceOpen_48(Index).Checked, LoadSwitchClose_48(Index).Checked), LoadID48(Index).Text, Val(LoadILimit48(Index).Text))
+		LoadClose_Click(LoadClose(Index), eventArgs)
+	End Sub
+
+	Private Function ChosenState(ByVal DeadfaceOpen As Boolean, ByVal SwitchClosed As Boolean) As Integer
+		If DeadfaceOpen Then Return -1
+		If SwitchClosed Then Return 1
+		Return 0
+	End Function
+
+	' A switch tile moves its side between 1 and 0, a deadface tile between -1 and 0.
+	Private Sub Load_400Switch_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_400Switch.Click, Load_400Switch.DoubleClick
+		Dim Index As Integer = Load_400Switch.GetIndex(eventSender)
+		Initialization.ConfirmAndSetLoadState("/1/external/" & (Index + 1) & "/v400", IIf(Variables.Loads(Index).LoadState400 = 1, 0, 1))
+	End Sub
+
+	Private Sub Load_48Switch_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_48Switch.Click, Load_48Switch.DoubleClick
+		Dim Index As Integer = Load_48Switch.GetIndex(eventSender)
+		Initialization.ConfirmAndSetLoadState("/1/external/" & (Index + 1) & "/v48", IIf(Variables.Loads(Index).LoadState48 = 1, 0, 1))
+	End Sub
+
+	Private Sub Load_400Deadface_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_400Deadface.Click, Load_400Deadface.DoubleClick
+		Dim Index As Integer = Load_400Deadface.GetIndex(eventSender)
+		Initialization.ConfirmAndSetLoadState("/1/external/" & (Index + 1) & "/v400", IIf(Variables.Loads(Index).LoadState400 = -1, 0, -1))
+	End Sub
+
+	Private Sub Load_48Deadface_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_48Deadface.Click, Load_48Deadface.DoubleClick
+		Dim Index As Integer = Load_48Deadface.GetIndex(eventSender)
+		Initialization.ConfirmAndSetLoadState("/1/external/" & (Index + 1) & "/v48", IIf(Variables.Loads(Index).LoadState48 = -1, 0, -1))
+	End Sub
+
+	Private Sub mnuDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDefault.Click
+		Initialization.DefaultData(1)
 	End Sub
 	
 	Private Sub MVConverterA_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)

@@ -38,7 +38,7 @@ Public Class StartTests
     ''' </summary>
     <Fact>
     Public Sub StartWithNothingListeningReportsBothControllersAndOpensMain()
-        Dim domain As AppDomain = AppDomain.CreateDomain("start", Nothing, AppDomain.CurrentDomain.SetupInformation)
+        Dim domain As AppDomain = AppDomain.CreateDomain("start", Nothing, New AppDomainSetup With {.ApplicationBase = IO.Path.GetDirectoryName(GetType(StartTests).Assembly.Location)})
         Try
             domain.SetData("folder", Program.Folder)
             domain.DoCallBack(AddressOf StartWithNothingListening)

@@ -61,6 +61,7 @@ Public Class NodeServer
         End Try
         Dim bytes() As Byte = Encoding.UTF8.GetBytes(reply)
         context.Response.StatusCode = status
+        context.Response.KeepAlive = False
         context.Response.ContentType = "text/xml; charset=utf-8"
         context.Response.ContentLength64 = bytes.Length
         context.Response.OutputStream.Write(bytes, 0, bytes.Length)
