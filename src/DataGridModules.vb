@@ -1766,6 +1766,22 @@ Namespace marsDataGrid
 
         Private CurrentRow As Integer
 
+        ''' <summary>
+        ''' Every vertical scroll passes here. CurrentRow keeps the row at the head of the view;
+        ''' when the table shrank under it (a cleared table), the grid is bound afresh, which puts
+        ''' the view back at its top row, before it scrolls.
+        ''' </summary>
+        Protected Overrides Sub GridVScrolled(ByVal sender As Object, ByVal se As ScrollEventArgs)
+            If ListManager IsNot Nothing AndAlso CurrentRow >= ListManager.Count AndAlso CurrentRow > 0 Then
+                Dim source As Object = DataSource
+                Dim member As String = DataMember
+                SetDataBinding(Nothing, "")
+                SetDataBinding(source, member)
+            End If
+            CurrentRow = se.NewValue
+            MyBase.GridVScrolled(sender, se)
+        End Sub
+
         Public Property marsDataGridCurrentRow() As Integer
             Get
                 ' The getter reports the scroll bar position, not the value last given to the
