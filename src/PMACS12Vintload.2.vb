@@ -81,5 +81,21 @@ Partial Friend Class PMACS12Vintload
         activeFlag = False
        
     End Sub
+
+    ' 12 V loads are /1/internal/(index+3). Send takes the box's name, limit (A) and switch radios.
+    Private Sub IntLoad12Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad12Send.Click
+        Dim Index As Short = IntLoad12Send.GetIndex(eventSender)
+        Initialization.SetLoadState("/1/internal/" & (Index + 3), IIf(IntLoad12SwitchClose(Index).Checked, 1, 0), LoadID12Int(Index).Text, Val(Int12ILimit(Index).Text))
+        IntLoad12Close_Click(IntLoad12Close(Index), eventArgs)
+    End Sub
+
+    Private Sub Switch12_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch12.Click, Switch12.DoubleClick
+        Dim Index As Short = Switch12.GetIndex(eventSender)
+        Initialization.ConfirmAndSetLoadState("/1/internal/" & (Index + 3), IIf(IntLoads12(Index).Load12S, 0, 1))
+    End Sub
+
+    Private Sub mnuDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDefault.Click
+        Initialization.DefaultData(4)
+    End Sub
 	
 End Class

@@ -47,6 +47,22 @@ Partial Friend Class PMACS48Vintload
 		' At most one group is open, so closing it clears activeFlag.
 		activeFlag = False
 	End Sub
+
+    ' 48 V loads are /1/internal/(index+10). Send takes the box's name, limit (A) and switch radios.
+    Private Sub IntLoad48Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad48Send.Click
+        Dim Index As Short = IntLoad48Send.GetIndex(eventSender)
+        Initialization.SetLoadState("/1/internal/" & (Index + 10), IIf(IntLoad48SwitchClose(Index).Checked, 1, 0), LoadID48Int(Index).Text, Val(Int48ILimit(Index).Text))
+        IntLoad48Close_Click(IntLoad48Close(Index), eventArgs)
+    End Sub
+
+    Private Sub Switch48_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch48.Click, Switch48.DoubleClick
+        Dim Index As Short = Switch48.GetIndex(eventSender)
+        Initialization.ConfirmAndSetLoadState("/1/internal/" & (Index + 10), IIf(IntLoads48(Index).Load48S, 0, 1))
+    End Sub
+
+    Private Sub mnuDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDefault.Click
+        Initialization.DefaultData(5)
+    End Sub
 	
 	Private Sub LabelIntLoad48_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LabelIntLoad48.DoubleClick, LabelIntLoad48.Click
 		Dim Index As Short = LabelIntLoad48.GetIndex(eventSender)

@@ -94,18 +94,17 @@ Friend Class PMACS5Vintload
         activeFlag = False
     End Sub
 
-    ' Joined by AddHandler in New. 5 V loads are /1/internal/1 and 2.
+    ' Joined by AddHandler in New.
+    ' 5 V loads are /1/internal/(index+1). Send takes the box's name, limit (A) and switch radios.
     Private Sub IntLoad5Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim Index As Short = IntLoad5Send.GetIndex(eventSender)
         Initialization.SetLoadState("/1/internal/" & (Index + 1), IIf(IntLoad5SwitchClose(Index).Checked, 1, 0), LoadID5Int(Index).Text, Val(Int5ILimit(Index).Text))
-        IntLoad5Config(Index).Visible = False
-        activeFlag = False
+        IntLoad5Close_Click(IntLoad5Close(Index), eventArgs)
     End Sub
 
     Private Sub Switch5_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim Index As Short = Switch5.GetIndex(eventSender)
         Initialization.ConfirmAndSetLoadState("/1/internal/" & (Index + 1), IIf(IntLoads5(Index).Load5S, 0, 1))
     End Sub
-
 
 End Class

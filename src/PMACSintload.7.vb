@@ -168,6 +168,78 @@ Partial Friend Class PMACSintload
         activeFlag = False
     End Sub
 
+    ' 48 V loads are /1/internal/(index+10). Send takes the box's name, limit (A) and switch radios.
+    Private Sub IntLoad48Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad48Send.Click
+        Dim Index As Short = IntLoad48Send.GetIndex(eventSender)
+        Initialization.SetLoadState("/1/internal/" & (Index + 10), IIf(IntLoad48SwitchClose(Index).Checked, 1, 0), LoadID48Int(Index).Text, Val(Int48ILimit(Index).Text))
+        IntLoad48Close_Click(IntLoad48Close(Index), eventArgs)
+    End Sub
+
+    Private Sub Switch48_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch48.Click, Switch48.DoubleClick
+        Dim Index As Short = Switch48.GetIndex(eventSender)
+        Initialization.ConfirmAndSetLoadState("/1/internal/" & (Index + 10), IIf(IntLoads48(Index).Load48S, 0, 1))
+    End Sub
+
+    ' Enter in a box's limit or name sends that box, as its Send button does.
+    Private Sub Int48ILimit_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Int48ILimit.KeyPress, LoadID48Int.KeyPress
+        If eventArgs.KeyChar = ChrW(13) Then
+            Dim Index As Short = IntLoad48Config.GetIndex(CType(eventSender, Control).Parent)
+            IntLoad48Send_Click(IntLoad48Send(Index), eventArgs)
+        End If
+    End Sub
+
+    ' 12 V loads are /1/internal/(index+3). Send takes the box's name, limit (A) and switch radios.
+    Private Sub IntLoad12Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad12Send.Click
+        Dim Index As Short = IntLoad12Send.GetIndex(eventSender)
+        Initialization.SetLoadState("/1/internal/" & (Index + 3), IIf(IntLoad12SwitchClose(Index).Checked, 1, 0), LoadID12Int(Index).Text, Val(Int12ILimit(Index).Text))
+        IntLoad12Close_Click(IntLoad12Close(Index), eventArgs)
+    End Sub
+
+    Private Sub Switch12_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch12.Click, Switch12.DoubleClick
+        Dim Index As Short = Switch12.GetIndex(eventSender)
+        Initialization.ConfirmAndSetLoadState("/1/internal/" & (Index + 3), IIf(IntLoads12(Index).Load12S, 0, 1))
+    End Sub
+
+    ' Enter in a box's limit or name sends that box, as its Send button does.
+    Private Sub Int12ILimit_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Int12ILimit.KeyPress, LoadID12Int.KeyPress
+        If eventArgs.KeyChar = ChrW(13) Then
+            Dim Index As Short = IntLoad12Config.GetIndex(CType(eventSender, Control).Parent)
+            IntLoad12Send_Click(IntLoad12Send(Index), eventArgs)
+        End If
+    End Sub
+
+    ' 5 V loads are /1/internal/(index+1). Send takes the box's name, limit (A) and switch radios.
+    Private Sub IntLoad5Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad5Send.Click
+        Dim Index As Short = IntLoad5Send.GetIndex(eventSender)
+        Initialization.SetLoadState("/1/internal/" & (Index + 1), IIf(IntLoad5SwitchClose(Index).Checked, 1, 0), LoadID5Int(Index).Text, Val(Int5ILimit(Index).Text))
+        IntLoad5Close_Click(IntLoad5Close(Index), eventArgs)
+    End Sub
+
+    Private Sub Switch5_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch5.Click, Switch5.DoubleClick
+        Dim Index As Short = Switch5.GetIndex(eventSender)
+        Initialization.ConfirmAndSetLoadState("/1/internal/" & (Index + 1), IIf(IntLoads5(Index).Load5S, 0, 1))
+    End Sub
+
+    ' Enter in a box's limit or name sends that box, as its Send button does.
+    Private Sub Int5ILimit_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Int5ILimit.KeyPress, LoadID5Int.KeyPress
+        If eventArgs.KeyChar = ChrW(13) Then
+            Dim Index As Short = IntLoad5Config.GetIndex(CType(eventSender, Control).Parent)
+            IntLoad5Send_Click(IntLoad5Send(Index), eventArgs)
+        End If
+    End Sub
+
+    Private Sub mnuDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDefault.Click
+        Initialization.DefaultData(2)
+    End Sub
+
+    Private Sub mnuDisconnect12V_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDisconnect12V.Click
+        Initialization.DefaultData(4)
+    End Sub
+
+    Private Sub mnuDisconnect48V_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDisconnect48V.Click
+        Initialization.DefaultData(5)
+    End Sub
+
     Private Sub mnuIntLoad48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIntLoad48.Click
 
         ' With one monitor GetUpperBound(0) is 0, and the view opens where and how it was last

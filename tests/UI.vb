@@ -41,6 +41,11 @@ Friend Module UI
         Run(Sub() target.GetType().GetMethod(handlerName, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(target, New Object() {sender, EventArgs.Empty}))
     End Sub
 
+    ''' <summary>Clicks a control as a person does: its Click event goes to whatever is joined to it.</summary>
+    Sub Click(ByVal target As Control)
+        Run(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {EventArgs.Empty}))
+    End Sub
+
     ''' <summary>
     ''' Runs work on the form thread and answers each message box it opens with answer; returns
     ''' the boxes' texts.
