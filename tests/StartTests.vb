@@ -33,31 +33,23 @@ Public Class StartTests
     End Sub
 
     ''' <summary>
-    ''' A start of its own, with fresh program state, in another application domain: the
-    ''' fixture's program already started against the stand-in.
+    ''' Logs in and starts the program afresh in an application domain of its own (the fixture's
+    ''' program has already started) with nothing listening at the service address.
     ''' </summary>
-    <Fact>
-    Public Sub StartWithNothingListeningReportsBothControllersAndOpensMain()
+    Private Function StartInOwnDomain(ByVal user As String, ByVal password As String) As AppDomain
         Dim domain As AppDomain = AppDomain.CreateDomain("start", Nothing, New AppDomainSetup With {.ApplicationBase = IO.Path.GetDirectoryName(GetType(StartTests).Assembly.Location)})
-        Try
-            domain.SetData("folder", Program.Folder)
-            domain.DoCallBack(AddressOf StartWithNothingListening)
-            Dim shown As String = CStr(domain.GetData("messages"))
-            Assert.Contains("Error in getting Node Power Controller status", shown)
-            Assert.Contains("Error in getting Power Supply Controller status", shown)
-            Assert.Contains("1. Server could be offline.", shown)
-            Assert.True(CBool(domain.GetData("messageWindowShown")))
-            Assert.Equal("Logged as Console", CStr(domain.GetData("login")))
-        Finally
-            AppDomain.Unload(domain)
-        End Try
-    End Sub
+        domain.SetData("folder", Program.Folder)
+        domain.SetData("user", user)
+        domain.SetData("password", password)
+        domain.DoCallBack(AddressOf StartWithNothingListening)
+        Return domain
+    End Function
 
     Private Shared Sub StartWithNothingListening()
         Dim domain As AppDomain = AppDomain.CurrentDomain
         Environment.SetEnvironmentVariable("PMACS_SERVICE_URL", "http://127.0.0.1:" & ProgramFixture.FreePort() & "/pmacs")
         ChDir(CStr(domain.GetData("folder")))
-        ProgramFixture.Login("1", "<watchstander-password>")
+        ProgramFixture.Login(CStr(domain.GetData("user")), CStr(domain.GetData("password")))
         UI.Run(Sub()
                    PMACSstartup.DefInstance.Show()
                    PMACSmain.DefInstance.threadLoadData.IsBackground = True
@@ -65,6 +57,38 @@ Public Class StartTests
                    domain.SetData("messages", MyMsgBoxForm.DefInstance.Label1.Text)
                    domain.SetData("messageWindowShown", MyMsgBoxForm.DefInstance.Visible)
                    domain.SetData("login", PMACSmain.DefInstance.Login.Text)
+                   domain.SetData("switchEnabled", PMACSextload.DefInstance.Load_400Switch(0).Enabled OrElse PMACSintload.DefInstance.Switch48(0).Enabled)
+                   domain.SetData("groundFaultShown", PMACSgroundfault.DefInstance.Set400V.Visible OrElse PMACSgroundfault.DefInstance.PauseGFDetection.Visible)
+                   domain.SetData("restoreEnabled", PMACSmain.DefInstance.mnuDisconnect.Enabled)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StartWithNothingListeningReportsBothControllersAndOpensMain()
+        Dim domain As AppDomain = StartInOwnDomain("1", "<watchstander-password>")
+        Try
+            Dim shown As String = CStr(domain.GetData("messages"))
+            Assert.Contains("Error in getting Node Power Controller status", shown)
+            Assert.Contains("Error in getting Power Supply Controller status", shown)
+            Assert.Contains("1. Server could be offline.", shown)
+            Assert.True(CBool(domain.GetData("messageWindowShown")))
+            Assert.Equal("Logged as Console", CStr(domain.GetData("login")))
+            Assert.True(CBool(domain.GetData("switchEnabled")))
+        Finally
+            AppDomain.Unload(domain)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RemoteStartDisablesTheControls()
+        Dim domain As AppDomain = StartInOwnDomain("remote", "<remote-password>")
+        Try
+            Assert.Equal("Logged as Remote Client", CStr(domain.GetData("login")))
+            Assert.False(CBool(domain.GetData("switchEnabled")))
+            Assert.False(CBool(domain.GetData("groundFaultShown")))
+            Assert.False(CBool(domain.GetData("restoreEnabled")))
+        Finally
+            AppDomain.Unload(domain)
+        End Try
     End Sub
 End Class
