@@ -6,7 +6,8 @@ Imports System.Globalization
 Public Class Load
     Public Id, Name, Bus As String
     Public Port As Integer
-    Public Switch, Deadface, Breaker As Integer
+    Public Switch, Deadface As Integer
+    Public Breaker As Integer = 1   ' 1 closed, 0 tripped
     Public CurrentLimit As Integer  ' mA
     Public Demand As Integer        ' mA the load draws when switched on
     Public ErrorText As String = "n/a"
@@ -77,7 +78,7 @@ Public Class Node
 
     ''' <summary>
     ''' State -1 opens the deadface, 0 connects the load switched off, 1 switches it on and resets
-    ''' its breaker. A limit of 0 or no name leaves the load's own. A load drawing more than its
+    ''' its breaker (1 closed). A limit of 0 or no name leaves the load's own. A load drawing more than its
     ''' limit trips its breaker.
     ''' </summary>
     Public Function SetLoad(ByVal Id As String, ByVal State As Integer, ByVal CurrentLimit As Integer, ByVal Name As String) As String
@@ -85,7 +86,7 @@ Public Class Node
         If l Is Nothing Then Return "unknown load " & Id
         l.Deadface = If(State = -1, 0, 1)
         l.Switch = If(State = 1, 1, 0)
-        If State = 1 Then l.Breaker = 0 : l.ErrorText = "n/a"
+        If State = 1 Then l.Breaker = 1 : l.ErrorText = "n/a"
         If CurrentLimit > 0 Then l.CurrentLimit = CurrentLimit
         If Not String.IsNullOrEmpty(Name) Then l.Name = Name
         CheckBreakers()
@@ -96,7 +97,7 @@ Public Class Node
         For Each l As Load In External.Concat(Internal)
             If l.Current > l.CurrentLimit Then
                 l.Switch = 0
-                l.Breaker = 1
+                l.Breaker = 0
                 l.ErrorText = "ovc"
             End If
         Next
