@@ -131,19 +131,20 @@ Public Class NodeServer
             Case "setSPSTc" : Node.SPSTc = CInt(Parameter(body, method, "value").InnerText) : result = Str("ok")
             Case Else : Throw New ArgumentException("Unknown method " & method.LocalName)
         End Select
-        Return "<m:" & method.LocalName & "Response xmlns:m=""urn:pmacs-test"">" & result.Replace("<return>", "<return xsi:type=""" & ReturnType & """>") & "</m:" & method.LocalName & "Response>"
+        Return "<m:" & method.LocalName & "Response xmlns:m=""urn:pmacs-test"">" & result & "</m:" & method.LocalName & "Response>"
     End Function
 
-    Private ReturnType As String
+    ''' <summary>The answer's return element, typed as the client's serializer needs it.</summary>
+    Private Shared Function Result(ByVal Type As String, ByVal Inner As String) As String
+        Return "<return xsi:type=""" & Type & """>" & Inner & "</return>"
+    End Function
 
     Private Function Int(ByVal Value As Integer) As String
-        ReturnType = "xsd:int"
-        Return "<return>" & Value & "</return>"
+        Return Result("xsd:int", Value)
     End Function
 
     Private Function Str(ByVal Value As String) As String
-        ReturnType = "xsd:string"
-        Return "<return>" & SecurityElement(Value) & "</return>"
+        Return Result("xsd:string", SecurityElement(Value))
     End Function
 
     Private Shared Function Field(ByVal Name As String, ByVal Value As Object) As String
@@ -162,17 +163,15 @@ Public Class NodeServer
     End Function
 
     Private Function LoadList(ByVal Loads As List(Of Load)) As String
-        ReturnType = "ns:loadListType"
         Dim items As New List(Of String)
         For Each l As Load In Loads
             items.Add(Field("port", l.Port) & Field("switch", l.Switch) & Field("deadface", l.Deadface) & Field("breaker", l.Breaker) &
                 Field("bus", l.Bus) & Field("error", l.ErrorText) & Field("current", l.Current) & Field("current_limit", l.CurrentLimit) & Field("name", l.Name))
         Next
-        Return "<return>" & Stamp() & ArrayOf("data", "ns:loadType", items) & "</return>"
+        Return Result("ns:loadListType", Stamp() & ArrayOf("data", "ns:loadType", items))
     End Function
 
     Private Function BusList() As String
-        ReturnType = "ns:busListType"
         Dim items As New List(Of String)
         For Each bus As String In {"external/v400", "external/v48", "external/v5", "internal/v48", "internal/v12", "internal/v5"}
             Dim side As String = bus.Split("/"c)(1)
@@ -180,36 +179,33 @@ Public Class NodeServer
             Dim voltage As Integer = If(Node.NodeControllerState() = 1, Node.BusVoltage(side), 0)
             items.Add(Field("current", current) & Field("voltage", voltage) & Field("name", bus))
         Next
-        Return "<return>" & Stamp() & ArrayOf("data", "ns:busType", items) & "</return>"
+        Return Result("ns:busListType", Stamp() & ArrayOf("data", "ns:busType", items))
     End Function
 
     Private Function SensorList() As String
-        ReturnType = "ns:sensorListType"
         Dim items As New List(Of String)
         For Each s As KeyValuePair(Of String, Double) In Node.Sensors
             items.Add(Field("name", s.Key) & Field("units", Node.Units(s.Key)) & Field("value", s.Value))
         Next
-        Return "<return>" & Stamp() & ArrayOf("data", "ns:sensorType", items) & "</return>"
+        Return Result("ns:sensorListType", Stamp() & ArrayOf("data", "ns:sensorType", items))
     End Function
 
     ''' <summary>Both converters share the 400 V bus; each of six stages takes a sixth of the node's voltage.</summary>
     Private Function MV() As String
-        ReturnType = "ns:mvType"
         Dim working As Integer = If(Node.NodeControllerState() = 1, 1, 0)
         Dim half400 As Integer = Node.BusCurrent(Node.External, "v400") \ 2
         Dim stages As New List(Of String)
         For i As Integer = 1 To 6
             stages.Add(CInt(Node.NodeVoltage() * 1000 / 6).ToString(CultureInfo.InvariantCulture))
         Next
-        Return "<return>" & Stamp() & Field("voltage", CInt(Node.NodeVoltage() * 1000)) & Field("current", CInt(Node.CableCurrent() * 1000)) &
+        Return Result("ns:mvType", Stamp() & Field("voltage", CInt(Node.NodeVoltage() * 1000)) & Field("current", CInt(Node.CableCurrent() * 1000)) &
             Field("current_diff", 0) & Field("v400a", working * 375000) & Field("i400a", half400) & Field("v400b", working * 375000) & Field("i400b", half400) &
             Field("aworking", working) & Field("bworking", working) & Field("aok", working) & Field("bok", working) & Field("s2open", 0) &
-            ArrayOf("astages", "xsd:int", stages) & ArrayOf("bstages", "xsd:int", stages) & "</return>"
+            ArrayOf("astages", "xsd:int", stages) & ArrayOf("bstages", "xsd:int", stages))
     End Function
 
     Private Function SPS() As String
-        ReturnType = "ns:spsType"
-        Return "<return>" & Field("current", CInt(Node.CableCurrent() * 1000)) & Field("voltage", If(Node.SPSState = 1, Node.SPSVoltage, 0)) &
-            Field("state", Node.SPSState) & Field("tc", Node.SPSTc) & "</return>"
+        Return Result("ns:spsType", Field("current", CInt(Node.CableCurrent() * 1000)) & Field("voltage", If(Node.SPSState = 1, Node.SPSVoltage, 0)) &
+            Field("state", Node.SPSState) & Field("tc", Node.SPSTc))
     End Function
 End Class
