@@ -93,7 +93,7 @@ Partial Friend Class PMACSgroundfault
             strTextBox = strTextBox & Status48 & "  "
 
             strTextBox = strTextBox & " Ground Fault current for Testing was "
-            strTextBox = strTextBox & Str(globalGFCurrent) & " uA  "
+            strTextBox = strTextBox & Str(GFReturn) & " uA  "
 
             PMACSgroundfault.DefInstance.GFCurrent.Text = CStr(GFReturn) & " uA"
             PMACSgroundfault.DefInstance.TextBoxGroundFaultStatus.Text = strTextBox

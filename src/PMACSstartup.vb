@@ -591,4 +591,12 @@ Friend Class PMACSstartup
         PMACSalarm.DefInstance.Show()
     End Sub
 
+    ''' <summary>
+    ''' Closing the PMACS window ends the program as File > Exit does: the worker threads are
+    ''' foreground threads that never return, so the process itself is ended.
+    ''' </summary>
+    Private Sub PMACSstartup_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        End
+    End Sub
+
 End Class

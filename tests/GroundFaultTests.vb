@@ -61,6 +61,7 @@ Public Class GroundFaultTests
         Try
             UI.Answering(DialogResult.Yes, Sub() UI.Handle(Screen, "GFTesting_Click"))
             Assert.Equal("Ground Fault Detection Passed", UI.Run(Function() Screen.GFDetect.Text))
+            Assert.EndsWith("Testing was  150 uA  ", UI.Run(Function() Screen.TextBoxGroundFaultStatus.Text))
             Program.Server.Node.SetValue("gf/test", "50")
             UI.Answering(DialogResult.Yes, Sub() UI.Handle(Screen, "GFTesting_Click"))
             Assert.Equal("Ground Fault Detection Failed", UI.Run(Function() Screen.GFDetect.Text))
