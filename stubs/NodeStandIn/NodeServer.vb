@@ -64,8 +64,13 @@ Public Class NodeServer
         context.Response.KeepAlive = False
         context.Response.ContentType = "text/xml; charset=utf-8"
         context.Response.ContentLength64 = bytes.Length
-        context.Response.OutputStream.Write(bytes, 0, bytes.Length)
-        context.Response.Close()
+        Try
+            context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+            context.Response.Close()
+        Catch ex As IOException
+            ' The client has hung up: it gets no answer, and the stand-in goes on serving.
+            context.Response.Abort()
+        End Try
     End Sub
 
     Private Shared Function SecurityElement(ByVal Text As String) As String
