@@ -141,6 +141,7 @@ Partial Module GroundFault
                     sString = sString & "2. Network cable could be disconnected." & vbCrLf & vbCrLf
                     sString = sString & "Exact text of exception error information is as follows:" & vbCrLf
                     sString = sString & tThreadVersionGFDetectionException.ToString()
+                    System.Diagnostics.Trace.WriteLine(sString)
                     '
                 End Try
                 ' End Try      For GF data pull.
