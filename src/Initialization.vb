@@ -723,17 +723,10 @@ Module Initialization
         ' into a string and parsed back with DateValue and TimeValue, so both steps depend on the
         ' same current culture.
         tempstring = DateAdd(DateInterval.Second, Seconds, DateSerial(1970, 1, 1))
-        'Microseconds need to be a two digit number, but c4 only sends one or two digits
-        If Microseconds / 100000 > 1 Then
-            holdmicro = Microseconds / 1000
-        ElseIf Microseconds / 10000 > 1 Then
-            holdmicro = Microseconds / 100
-        Else
-            holdmicro = Microseconds / 10
-        End If
-        ' The "###" pattern prints no digits for 0, so a zero fraction leaves nothing after the
-        ' final dot.
-        mymicroseconds = Format(holdmicro, "###")
+        'Microseconds are shown as whole milliseconds, three digits after the dot
+        holdmicro = Microseconds \ 1000
+        ' The "000" pattern pads to three digits, so a zero fraction shows as "000".
+        mymicroseconds = Format(holdmicro, "000")
         tempdate = DateValue(tempstring)
         mydate = CType(tempdate, Date)
         tempdate = Format(mydate, "yyyy.MM.dd")
@@ -742,7 +735,7 @@ Module Initialization
         ' Pads the seconds to two digits, so 1 becomes "01".
         myseconds = Format(CType(myseconds, Double), "0#")
         temptime = FormatDateTime(CType(temptime, Date), DateFormat.ShortTime)
-        ' Example: Seconds 86461 and Microseconds 4567 give "1970.01.02   00:01:01.457", because
+        ' Example: Seconds 86461 and Microseconds 4567 give "1970.01.02   00:01:01.004", because
         ' ShortTime prints 24-hour hours and minutes.
         ConvertTime = tempdate & "   " & temptime & ":" & myseconds & "." & mymicroseconds
 
@@ -768,10 +761,10 @@ Module Initialization
         Do
             StartTime = Microsoft.VisualBasic.DateAndTime.Timer
             Do While (Variables.lockCriticalCodeCount > 0)
-                ' Timer counts seconds since midnight. A wait that spans midnight gives a
-                ' difference near 86400 and trips the 30-second limit at once, here and in the
-                ' matching wait in LoadDataVersionWithCriticalCodeProtected.
-                ElapsedTime = Math.Abs(StartTime - Microsoft.VisualBasic.DateAndTime.Timer)
+                ' Timer counts seconds since midnight, so the difference is taken modulo 86400
+                ' to carry a wait across midnight, here and in the matching wait in
+                ' LoadDataVersionWithCriticalCodeProtected.
+                ElapsedTime = (Microsoft.VisualBasic.DateAndTime.Timer - StartTime + 86400) Mod 86400
                 If ElapsedTime > 30 Then
                     errMessage = "Error in Sub LoadDataWorkerThread() that is in a child thread." & vbCrLf & vbCrLf
                     errMessage = errMessage & "Should never occur." & vbCrLf
@@ -1003,11 +996,11 @@ Module Initialization
         'thread synchronization code.
         'Start *****
         StartTime = Microsoft.VisualBasic.DateAndTime.Timer
-        ' Waits for the count to reach zero before publishing. After 30 seconds it reports, sets
-        ' the 9999 failure marker and jumps to Cleanup3. That skips both the writes and the
-        ' increment, so the count is left as it was.
-        Do While (Variables.lockCriticalCodeCount > 0)
-            ElapsedTime = Math.Abs(StartTime - Microsoft.VisualBasic.DateAndTime.Timer)
+        ' Waits until the count can be moved from zero to one in a single step before publishing.
+        ' After 30 seconds it reports, sets the 9999 failure marker and jumps to Cleanup3. That
+        ' skips the writes without taking the count, so the count is left as it was.
+        Do While (System.Threading.Interlocked.CompareExchange(Variables.lockCriticalCodeCount, 1, 0) <> 0)
+            ElapsedTime = (Microsoft.VisualBasic.DateAndTime.Timer - StartTime + 86400) Mod 86400
             If ElapsedTime > 30 Then
                 errMessage = "Error in Sub LoadDataVersionWithCriticalCodeProtected()." & vbCrLf & vbCrLf
                 errMessage = errMessage & "Should never occur.  TIMEOUT." & vbCrLf
@@ -1019,9 +1012,7 @@ Module Initialization
         Loop
         'End **********************
 
-        tempvallongreturned = (System.Threading.Interlocked.Increment(Variables.lockCriticalCodeCount)) 'pause others from executing critical code section
-
-        ' After the increment the count must be exactly 1; any other value means another thread
+        ' After taking the count it must be exactly 1; any other value means another thread
         ' entered at the same moment. The message is shown, but the writes below still go ahead.
         If Variables.lockCriticalCodeCount <> 1 Then
             'Stopping the program in debug mode here should never occur (as should never get here).

@@ -101,6 +101,11 @@ Public Class LiveDataTests
     End Sub
 
     <Fact>
+    Public Sub TimesShowTheMillisecondsOfTheMicroseconds()
+        Assert.EndsWith(":01.004", Initialization.ConvertTime(86461, 4567))
+    End Sub
+
+    <Fact>
     Public Sub ServerGoneWarnsAndServerBackBringsDataBack()
         UI.Run(Sub() PMACSextload.DefInstance.Show())
         Program.Server.Stop()
