@@ -33,7 +33,11 @@ Partial Friend Class PMACSfaultlocation
                 state = 1
                 ' Any reply other than exactly "ok" is treated as busy, and the run state, buttons
                 ' and timer are rolled back.
-                ServerAlreadyInUse = AlohaService.setSPSState(state)
+                Try
+                    ServerAlreadyInUse = AlohaService.setSPSState(state)
+                Catch
+                    ServerAlreadyInUse = ""
+                End Try
                 If ServerAlreadyInUse = "ok" Then
                     MsgBox("Shore Power Supply is now ON.")
                 Else

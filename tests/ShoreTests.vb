@@ -67,5 +67,15 @@ Public Class ShoreTests
         Assert.False(Variables.wantPauseLoadDataThread)
         Program.Server.Node.FindLoad("/1/external/8/v48").Name = "Seismometer"
         UI.WaitFor(Function() PMACSextload.DefInstance.LoadID48(7).Text = "Seismometer")
+        Program.Server.Node.SPSState = 0
+        UI.WaitFor(Function() Variables.Shore.ShoreState = 0)
+        Program.Server.Stop()
+        Try
+            boxes = UI.Answering(DialogResult.Yes, Sub() UI.Handle(location, "FLRun_Click"))
+            Assert.Equal("Server is Busy at this moment. Try running Fault Location at another time.", boxes.Last())
+            Assert.False(Variables.wantPauseLoadDataThread)
+        Finally
+            Program.StartServer()
+        End Try
     End Sub
 End Class
