@@ -186,7 +186,11 @@ Partial Friend Class PMACSmain
             threadLoadData.Start()
             threadGfMeasure.Start()
         Catch objException As System.Exception
-            MessageBox.Show(objException.Message, objException.InnerException.ToString, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If objException.InnerException Is Nothing Then
+                MessageBox.Show(objException.Message, objException.GetType().ToString, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Else
+                MessageBox.Show(objException.Message, objException.InnerException.ToString, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End Try
 
         TimerUpdateTime.Enabled = True
