@@ -26,7 +26,7 @@ Partial Friend Class PMACSmain
         ' midnight, so the difference is the number of seconds spent waiting. After 30 seconds the
         ' routine gives up before taking the lock, which is why that exit path has no matching
         ' decrement.
-        Do While lockCriticalCodeCount > 0
+        Do While Threading.Interlocked.CompareExchange(lockCriticalCodeCount, 1, 0) <> 0
             If Math.Abs(TimerOutputGF - VB.Timer) > 30 Then
                 displayText = "Error in Sub CopyNewSoapGroundFaultValuesAndUpdateGUIdisplay()." & vbCrLf & vbCrLf
                 displayText = displayText & "Should never occur." & vbCrLf
@@ -38,8 +38,7 @@ Partial Friend Class PMACSmain
                 Exit Sub
             End If
         Loop
-        ' Lock the Critical Code For Thread Synchronization Before Modifying Variables
-        Threading.Interlocked.Increment(lockCriticalCodeCount)
+        ' The Critical Code was locked by the CompareExchange above, before any variables are read
 
         ' See Which Ground Fault Sensor That Just Got New Data.
         If globalLastGFbusSoapRotateCounter >= 1 And globalLastGFbusSoapRotateCounter <= 4 Then
@@ -57,6 +56,9 @@ Partial Friend Class PMACSmain
             ' The current is copied while the lock is held, so the bus name and its value come
             ' from the same update.
             tempValue = globalGFCurrent
+            If testing Then
+                tempBus = "test"
+            End If
         ElseIf globalLastGFbusSoapRotateCounter = 9999 Then
             GoTo SkipFirstCriticalCode
         End If
@@ -345,6 +347,7 @@ SkipFirstCriticalCode:
                 errorstring = errorstring & "Possible reasons include the following:" & vbCrLf
                 errorstring = errorstring & "1. Server could be offline." & vbCrLf
                 errorstring = errorstring & "2. Network cable could be disconnected." & vbCrLf & vbCrLf
+                ShowMessage(errorstring)
                 FirstEventFlagPSC = False
             End If
         ElseIf PSCState = 0 Then
@@ -355,6 +358,7 @@ SkipFirstCriticalCode:
                 errorstring = errorstring & "Possible reasons include the following:" & vbCrLf
                 errorstring = errorstring & "1. Power Supply Controller power cycling." & vbCrLf
                 errorstring = errorstring & "2. Possible failure in Data Communications Subsystem." & vbCrLf & vbCrLf
+                ShowMessage(errorstring)
                 FirstEventFlagPSCState = False
             End If
         Else
