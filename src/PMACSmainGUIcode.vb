@@ -18,7 +18,7 @@ Partial Friend Class PMACSmain
 		' This Subroutine Locks Out All Other Threads From Reading / Writing / Copying
 		' Data While It Grabs The Global Soap Data And Hands The Flags Back To The Child Threads.
 		'
-		' The Child Thread Flags Are Read Here, Before They Get Reset Below.
+		' The Child Thread Flags Are Read Inside The Critical Section Below, Before They Get Reset.
 		'
 		Dim varHasGottenNewScienceValues As Boolean = ChildThreadHasGotNewScienceValues
 		Dim varHasGottenNewShoreValues As Boolean = ChildThreadHasGotNewShoreValues
@@ -35,7 +35,7 @@ Partial Friend Class PMACSmain
 		Dim startTime As Double = Microsoft.VisualBasic.Timer
 		' Spins until no other critical section holds the count. Timer is seconds since midnight,
 		' so the 30 second limit is measured on that clock.
-		Do While lockCriticalCodeCount > 0
+		Do While Interlocked.CompareExchange(lockCriticalCodeCount, 1, 0) <> 0
 			If Math.Abs(startTime - Microsoft.VisualBasic.Timer) > 30 Then 'The Big Problem Delay Is To Many Critical Code Sections That Haven't Exited
 				Dim msg As String
 				msg = "Error in Sub TimerLoadData_Tick(." & vbCrLf & vbCrLf
@@ -49,7 +49,14 @@ Partial Friend Class PMACSmain
 				Exit Sub
 			End If
 		Loop
-		Interlocked.Increment(lockCriticalCodeCount) 'Get Exclusive Access To Critical Code.
+		' Exclusive Access To Critical Code Is Held From Here (The Loop Above Set The Count To 1).
+		varHasGottenNewScienceValues = ChildThreadHasGotNewScienceValues
+		varHasGottenNewShoreValues = ChildThreadHasGotNewShoreValues
+		varGotExtLoadData = GotExtLoadData
+		varGotIntLoadData = GotIntLoadData
+		varGotBusData = GotBusData
+		varGotSensorData = GotSensorData
+		varGotMVData = GotMVData
 		
 		'
 		' This Is The Main Thread
