@@ -94,6 +94,7 @@ Friend Class PMACSshore
         Frame3.Enabled = True
     End Sub
     Private Sub SetShoreLimits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetShoreLimits.Click
+        Variables.activeFlag = True
         Frame2.Visible = True
         Frame2.Enabled = True
     End Sub
