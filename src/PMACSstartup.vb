@@ -491,9 +491,10 @@ Friend Class PMACSstartup
 
             ' Load state is seeded only for the local console (LoginType 1), and only when the
             ' node controller answered with state 1. Remote clients and an unreachable node leave
-            ' the IntLoads old-state fields untouched. getLoads sits outside any Try, so an
-            ' exception from it leaves this method.
+            ' the IntLoads old-state fields untouched. A failed getLoads only beeps, and startup
+            ' continues.
             If (Variables.globalNPCStatus = True And Variables.NPCState = 1) And Variables.LoginType = 1 Then
+                Try
                 Host = "/1/internal"
                 objLoadList = objLoad.getLoads(Host)
 
@@ -558,6 +559,10 @@ Friend Class PMACSstartup
 
                 Next
 
+                Catch ERROR_No_Load As Exception
+                    Beep()
+                    Variables.globalLastReqestSoapCount = 9999
+                End Try
             End If
 
             'max row size for alarm events data grid
