@@ -439,9 +439,9 @@ Module WriteAndAlert
 			msg = msg & " " & MVConverter.bstages(pk)
 		Next pk
 
-		' FName carries no folder, so the file is opened relative to the process's current
-		' directory, not DirName.
-		FileOpen(14, FName, OpenMode.Append)
+		' FName is joined to DirName, so the file is opened in the day folder, not relative to
+		' the process's current directory.
+		FileOpen(14, DirName & "\" & FName, OpenMode.Append)
 		PrintLine(14, msg)
 		FileClose(14)
 
@@ -634,7 +634,7 @@ Module WriteAndAlert
         msg = msg & " " & Right(str1, 18)
         str1 = "                " + Row.Item("New Current Limit")
         msg = msg & " " & Right(str1, 18)
-        str1 = "                " + Row.Item("Description")
+        str1 = "                                  " + Row.Item("Description")
         msg = msg & " " & Right(str1, 34)
 
         FileOpen(16, FilePathName, OpenMode.Append)

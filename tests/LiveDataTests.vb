@@ -98,6 +98,12 @@ Public Class LiveDataTests
             Dim file As String = Path.Combine(Program.DayFolder, name)
             UI.WaitFor(Function() IO.File.Exists(file) AndAlso New FileInfo(file).Length > 0)
         Next
+        ' The day folder exists now, so no writer enters it again: the converter rows still go there.
+        ChDir(Program.Folder)
+        Dim converter As String = Path.Combine(Program.DayFolder, "MVConverter.csv")
+        Dim written As Long = New FileInfo(converter).Length
+        UI.WaitFor(Function() New FileInfo(converter).Length > written)
+        Assert.False(IO.File.Exists(Path.Combine(Program.Folder, "MVConverter.csv")))
     End Sub
 
     <Fact>
