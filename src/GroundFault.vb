@@ -86,14 +86,14 @@ Partial Module GroundFault
             '                          BEGIN CRITICAL CODE
             tCheckForFlagToChange = Microsoft.VisualBasic.DateAndTime.Timer
             '
-            Do While (Variables.lockCriticalCodeCount > 0)
+            Do While (System.Threading.Interlocked.CompareExchange(Variables.lockCriticalCodeCount, 1, 0) <> 0)
                 '
                 '   Deadlock catch.
                 '   Should NEVER occur.
                 '   Should only occur if there is a programing logic error.
                 '   Should only occur during absurd situation, if ever.
                 '
-                tDiff = Math.Abs(tCheckForFlagToChange - DateAndTime.Timer)
+                tDiff = (DateAndTime.Timer - tCheckForFlagToChange + 86400) Mod 86400
                 '
                 If tDiff > 30.0 Then
                     '
@@ -114,8 +114,7 @@ Partial Module GroundFault
                 '
             Loop
             '
-            System.Threading.Interlocked.Increment(Variables.lockCriticalCodeCount)
-            ' Only this copy may sit between Increment and Decrement; leaving early here keeps the
+            ' Only this copy may sit between CompareExchange and Decrement; leaving early here keeps the
             ' count above zero, and the other waiter then times out after 30 seconds.
             bLocalThreadSafeBooleanContainer = Variables.wantGFchildThreadToInvokeSoapMethod
             System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount)
@@ -165,7 +164,6 @@ Partial Module GroundFault
         Dim current As Integer
 
         WaitForCriticalCode()
-        System.Threading.Interlocked.Increment(Variables.lockCriticalCodeCount)
         If Variables.globalGFbusSoapRotateCounter = Variables.globalLastGFbusSoapRotateCounter Then
             Variables.globalGFbusSoapRotateCounter = Variables.globalGFbusSoapRotateCounter Mod 4 + 1
         End If
@@ -175,7 +173,6 @@ Partial Module GroundFault
         current = gfService.checkGF(Choose(busNumber, "v400", "v400r", "v48", "v48r"))
 
         WaitForCriticalCode()
-        System.Threading.Interlocked.Increment(Variables.lockCriticalCodeCount)
         Variables.globalGFCurrent = current
         Variables.globalLastGFbusSoapRotateCounter = busNumber
         Variables.GroundFaultChildThreadHasGotNewValues = True
@@ -183,7 +180,7 @@ Partial Module GroundFault
     End Sub
 
     Private Sub WaitForCriticalCode()
-        Do While (Variables.lockCriticalCodeCount > 0)
+        Do While (System.Threading.Interlocked.CompareExchange(Variables.lockCriticalCodeCount, 1, 0) <> 0)
             Thread.Sleep(1)
         Loop
     End Sub
@@ -209,14 +206,14 @@ Partial Module GroundFault
         '
         tCheckForFlagToChange = Microsoft.VisualBasic.DateAndTime.Timer
         '
-        Do While (Variables.lockCriticalCodeCount > 0)
+        Do While (System.Threading.Interlocked.CompareExchange(Variables.lockCriticalCodeCount, 1, 0) <> 0)
             '
             '   Deadlock catch.
             '   Should NEVER occur.
             '   Should only occur if there is a programing logic error.
             '   Should only occur during absurd situation, if ever.
             '
-            tDiff = Math.Abs(tCheckForFlagToChange - DateAndTime.Timer)
+            tDiff = (DateAndTime.Timer - tCheckForFlagToChange + 86400) Mod 86400
             '
             If tDiff > 30.0 Then
                 '
@@ -235,7 +232,6 @@ Partial Module GroundFault
             '
         Loop
         '
-        System.Threading.Interlocked.Increment(Variables.lockCriticalCodeCount)
         ' Take one snapshot of the counter, so every branch below uses the same value.
         iLocalThreadSafeCounterContainer = Variables.globalGFbusSoapRotateCounter
         System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount)

@@ -760,7 +760,7 @@ Module Initialization
         tempstringovflowchk = ""
         Do
             StartTime = Microsoft.VisualBasic.DateAndTime.Timer
-            Do While (Variables.lockCriticalCodeCount > 0)
+            Do While (System.Threading.Interlocked.CompareExchange(Variables.lockCriticalCodeCount, 1, 0) <> 0)
                 ' Timer counts seconds since midnight, so the difference is taken modulo 86400
                 ' to carry a wait across midnight, here and in the matching wait in
                 ' LoadDataVersionWithCriticalCodeProtected.
@@ -779,7 +779,6 @@ Module Initialization
             ' The count is held only long enough to read the request flag.
             ' ChildThreadHasGotNewValues is cleared before the fetch starts, so it reads False
             ' until this round's data has been published.
-            tempvallongreturned = (System.Threading.Interlocked.Increment(Variables.lockCriticalCodeCount)) 'pause others from executing critical code section
             tempvalbooleanrtn1 = Variables.wantToInvokeSoapLoadDataMethod
             If tempvalbooleanrtn1 = True Then Variables.ChildThreadHasGotNewValues = False
             tempvallongreturned = (System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount)) 'resume others executing thread safe critical code sections
@@ -797,6 +796,7 @@ Module Initialization
                     errMessage = errMessage & "2. Network cable could be disconnected." & vbCrLf & vbCrLf
                     errMessage = errMessage & "Exact text of exception error information is as follows:" & vbCrLf
                     errMessage = errMessage & ex.ToString 'Error information text returned by Visual Basic.Net
+                    System.Diagnostics.Trace.WriteLine(errMessage)
                 End Try
             End If
         Loop

@@ -774,8 +774,8 @@ Partial Friend Class PMACSmain
             ' thread, so the form neither repaints nor handles input until it ends.
             ' DateAndTime.Timer gives seconds, so a start of 100.5 and a current value of 131.0
             ' give deltaT 30.5, which passes the 30-second limit.
-            Do While lockCriticalCodeCount > 0
-                deltaT = Math.Abs(startTime - VB.DateAndTime.Timer)
+            Do While System.Threading.Interlocked.CompareExchange(lockCriticalCodeCount, 1, 0) <> 0
+                deltaT = (VB.DateAndTime.Timer - startTime + 86400) Mod 86400
                 If deltaT > 30 Then
                     'something is wrong here
                     HelpMsg = "Error in Sub TimerLoadData_Tick()." & vbNewLine & vbNewLine
@@ -791,7 +791,6 @@ Partial Friend Class PMACSmain
 
             ' The counter stays raised while the two flags change, so code that waits on
             ' lockCriticalCodeCount treats the section as busy.
-            System.Threading.Interlocked.Increment(lockCriticalCodeCount)
             globalHaveCalledTimerLoadDataTick = True 'global "Last" variable
             ' Raising the request makes the next tick take the first branch above, which clears it
             ' again.

@@ -26,8 +26,8 @@ Partial Friend Class PMACSmain
 
         ' Busy-waits on the GUI thread until no other code holds the shared counter; Timer counts
         ' seconds, so 30 means 30 seconds.
-        While lockCriticalCodeCount > 0
-            deltaTimeFastPollLock = Math.Abs(patientFastPollLockStartTime1 - Microsoft.VisualBasic.Timer)
+        While System.Threading.Interlocked.CompareExchange(lockCriticalCodeCount, 1, 0) <> 0
+            deltaTimeFastPollLock = (Microsoft.VisualBasic.Timer - patientFastPollLockStartTime1 + 86400) Mod 86400
             If deltaTimeFastPollLock > 30 Then
                 'this section of code is a hack. We know sometimes the graphics update loop gets in.
                 '2/11/8  Right now, cure is to put in a message and just have the program reset/exit
@@ -48,7 +48,6 @@ Partial Friend Class PMACSmain
                 Exit Sub
             End If
         End While
-        System.Threading.Interlocked.Increment(lockCriticalCodeCount)
         'start of thread-safe code section. Only manipulate global variables in thread-safe section
         Dim globalHadGroundFaultReceivedSoapValuesTemp As Boolean = GroundFaultChildThreadHasGotNewValues
         If GroundFaultChildThreadHasGotNewValues = True Then
@@ -67,7 +66,7 @@ Partial Friend Class PMACSmain
                 globalHadGroundFaultReceivedSoapValuesTemp = False
             End If
         End If
-        ' Must pair with the increment above; no exit path may run between them.
+        ' Must pair with the CompareExchange above; no exit path may run between them.
         System.Threading.Interlocked.Decrement(lockCriticalCodeCount)
         'end of critical code section
 
@@ -79,8 +78,8 @@ Partial Friend Class PMACSmain
             If globalHaveCalledGroundFaultTimerTickOnce = False Then
                 patientFastPollLockStartTime1 = Microsoft.VisualBasic.Timer
 
-                While lockCriticalCodeCount > 0
-                    deltaTimeFastPollLock = Math.Abs(patientFastPollLockStartTime1 - Microsoft.VisualBasic.Timer)
+                While System.Threading.Interlocked.CompareExchange(lockCriticalCodeCount, 1, 0) <> 0
+                    deltaTimeFastPollLock = (Microsoft.VisualBasic.Timer - patientFastPollLockStartTime1 + 86400) Mod 86400
                     If deltaTimeFastPollLock > 30 Then
                         'this section of code is a hack. We know sometimes the graphics update loop gets in.
                         '2/11/8  Right now, cure is to put in a message and just have the program reset/exit
@@ -99,7 +98,6 @@ Partial Friend Class PMACSmain
                         Exit Sub
                     End If
                 End While
-                System.Threading.Interlocked.Increment(lockCriticalCodeCount)
 
                 globalHaveCalledGroundFaultTimerTickOnce = True
                 ' A later tick turns this into the worker request inside its counted section.

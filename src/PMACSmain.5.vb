@@ -27,7 +27,7 @@ Partial Friend Class PMACSmain
         ' routine gives up before taking the lock, which is why that exit path has no matching
         ' decrement.
         Do While Threading.Interlocked.CompareExchange(lockCriticalCodeCount, 1, 0) <> 0
-            If Math.Abs(TimerOutputGF - VB.Timer) > 30 Then
+            If (VB.Timer - TimerOutputGF + 86400) Mod 86400 > 30 Then
                 displayText = "Error in Sub CopyNewSoapGroundFaultValuesAndUpdateGUIdisplay()." & vbCrLf & vbCrLf
                 displayText = displayText & "Should never occur." & vbCrLf
                 displayText = displayText & "Critical thread safe code has been locked for more than 30 seconds." & vbCrLf
@@ -63,7 +63,7 @@ Partial Friend Class PMACSmain
             GoTo SkipFirstCriticalCode
         End If
 
-' Both the bus path and the 9999 path arrive here, so every increment above is matched by exactly
+' Both the bus path and the 9999 path arrive here, so the lock taken above is matched by exactly
 ' one decrement.
 SkipFirstCriticalCode:
         ' Unlock the Critical Code For Thread Synchronization

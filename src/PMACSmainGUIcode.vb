@@ -36,7 +36,7 @@ Partial Friend Class PMACSmain
 		' Spins until no other critical section holds the count. Timer is seconds since midnight,
 		' so the 30 second limit is measured on that clock.
 		Do While Interlocked.CompareExchange(lockCriticalCodeCount, 1, 0) <> 0
-			If Math.Abs(startTime - Microsoft.VisualBasic.Timer) > 30 Then 'The Big Problem Delay Is To Many Critical Code Sections That Haven't Exited
+			If (Microsoft.VisualBasic.Timer - startTime + 86400) Mod 86400 > 30 Then 'The Big Problem Delay Is To Many Critical Code Sections That Haven't Exited
 				Dim msg As String
 				msg = "Error in Sub TimerLoadData_Tick(." & vbCrLf & vbCrLf
 				msg = msg & "Should never occur." & vbCrLf
