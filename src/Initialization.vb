@@ -751,7 +751,6 @@ Module Initialization
         Dim errMessage As String
         Dim ElapsedTime As Double
         Dim StartTime As Double
-        Dim tempvallongreturned As Long
         Dim tempvalbooleanrtn1 As Boolean
         Dim tempstringovflowchk As String
         Dim returnedValueIsObject As Object
@@ -781,7 +780,7 @@ Module Initialization
             ' until this round's data has been published.
             tempvalbooleanrtn1 = Variables.wantToInvokeSoapLoadDataMethod
             If tempvalbooleanrtn1 = True Then Variables.ChildThreadHasGotNewValues = False
-            tempvallongreturned = (System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount)) 'resume others executing thread safe critical code sections
+            System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount) 'resume others executing thread safe critical code sections
             If tempvalbooleanrtn1 = True Then
                 Try
                     'Get science node and shore power supply data ********
@@ -820,7 +819,6 @@ Module Initialization
         Dim m2 As String
         Dim ElapsedTime As Double
         Dim StartTime As Double
-        Dim tempvallongreturned As Long
         Dim errMessage As String
         Dim returnedValueOrError As Integer
 
@@ -1037,7 +1035,7 @@ Module Initialization
         Variables.globalSpsType = spsData
         'End new code block on Jan 3, 2007.
 
-        tempvallongreturned = (System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount)) 'resume others executing thread safe critical code sections
+        System.Threading.Interlocked.Decrement(Variables.lockCriticalCodeCount) 'resume others executing thread safe critical code sections
 Cleanup3:
         'End 011807 New code resides above.
     End Function

@@ -12,8 +12,8 @@ Partial Friend Class PMACSfaultlocation
         Dim AlohaService As New edu.bellanex.calveto.aloha.load_service
 
 		Reply = MsgBox("To run Fault Location, PMACS will have to lower the shore voltage output below normal operating condition. Continue?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Confirm Operation")
-        ' 6 is the Yes result; answering No changes nothing.
-        If Reply = 6 Then
+        ' Answering No changes nothing.
+        If Reply = MsgBoxResult.Yes Then
             FLRun.Enabled = False
             FLStop.Enabled = True
 
