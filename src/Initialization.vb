@@ -842,6 +842,7 @@ Module Initialization
             errMessage = errMessage & "2. Network cable could be disconnected." & vbCrLf & vbCrLf
             errMessage = errMessage & "Exact text of exception error information is as follows:" & vbCrLf
             errMessage = errMessage & ex.ToString & vbCrLf 'Error information text returned by Visual Basic.Net
+            System.Diagnostics.Trace.WriteLine(errMessage)
             Variables.globalLastReqestSoapCount = 9999
         End Try
         Try
@@ -857,6 +858,7 @@ Module Initialization
             errMessage = errMessage & "2. Network cable could be disconnected." & vbCrLf & vbCrLf
             errMessage = errMessage & "Exact text of exception error information is as follows:" & vbCrLf
             errMessage = errMessage & ex.ToString & vbCrLf 'Error information text returned by Visual Basic.Net
+            System.Diagnostics.Trace.WriteLine(errMessage)
             Variables.globalLastReqestSoapCount = 9999
         End Try
         ' Forcing NPCState to 0 skips every node request and clears the node Got flags below. The
