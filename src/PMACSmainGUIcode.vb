@@ -20,13 +20,13 @@ Partial Friend Class PMACSmain
 		'
 		' The Child Thread Flags Are Read Inside The Critical Section Below, Before They Get Reset.
 		'
-		Dim varHasGottenNewScienceValues As Boolean = ChildThreadHasGotNewScienceValues
-		Dim varHasGottenNewShoreValues As Boolean = ChildThreadHasGotNewShoreValues
-		Dim varGotExtLoadData As Boolean = GotExtLoadData
-		Dim varGotIntLoadData As Boolean = GotIntLoadData
-		Dim varGotBusData As Boolean = GotBusData
-		Dim varGotSensorData As Boolean = GotSensorData
-		Dim varGotMVData As Boolean = GotMVData
+		Dim varHasGottenNewScienceValues As Boolean
+		Dim varHasGottenNewShoreValues As Boolean
+		Dim varGotExtLoadData As Boolean
+		Dim varGotIntLoadData As Boolean
+		Dim varGotBusData As Boolean
+		Dim varGotSensorData As Boolean
+		Dim varGotMVData As Boolean
 		Dim TotalLoad5Current As Double
 		Dim TotalLoad12Current As Double
 		Dim TotalLoad48Current As Double
