@@ -842,7 +842,6 @@ Module Initialization
             errMessage = errMessage & "2. Network cable could be disconnected." & vbCrLf & vbCrLf
             errMessage = errMessage & "Exact text of exception error information is as follows:" & vbCrLf
             errMessage = errMessage & ex.ToString & vbCrLf 'Error information text returned by Visual Basic.Net
-            System.Diagnostics.Trace.WriteLine(errMessage)
             Variables.globalLastReqestSoapCount = 9999
         End Try
         Try
@@ -858,9 +857,10 @@ Module Initialization
             errMessage = errMessage & "2. Network cable could be disconnected." & vbCrLf & vbCrLf
             errMessage = errMessage & "Exact text of exception error information is as follows:" & vbCrLf
             errMessage = errMessage & ex.ToString & vbCrLf 'Error information text returned by Visual Basic.Net
-            System.Diagnostics.Trace.WriteLine(errMessage)
             Variables.globalLastReqestSoapCount = 9999
         End Try
+        ' Both status errors gather in errMessage, so it is logged once, after both queries.
+        If errMessage <> "" Then System.Diagnostics.Trace.WriteLine(errMessage)
         ' Forcing NPCState to 0 skips every node request and clears the node Got flags below. The
         ' shore request still runs when PSCState is 1.
         If wantPauseLoadDataThread = True Then Variables.NPCState = 0  'A workaround to skip testing Load hardware
