@@ -186,11 +186,7 @@ Partial Friend Class PMACSmain
             threadLoadData.Start()
             threadGfMeasure.Start()
         Catch objException As System.Exception
-            If objException.InnerException Is Nothing Then
-                MessageBox.Show(objException.Message, objException.GetType().ToString, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Else
-                MessageBox.Show(objException.Message, objException.InnerException.ToString, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
+            MessageBox.Show(objException.Message, If(objException.InnerException Is Nothing, objException.GetType().ToString, objException.InnerException.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         TimerUpdateTime.Enabled = True
